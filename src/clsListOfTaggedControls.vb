@@ -14,9 +14,9 @@ Public Class clsListOfTaggedControls
         findTaggedControls(parent)
     End Sub
 
-    Private Sub findTaggedControls(ByVal panelResefnce As Control)
+    Private Sub findTaggedControls(ByVal parentControl As Control)
         Try
-            For Each mypanel As Control In panelResefnce.Controls
+            For Each mypanel As Control In parentControl.Controls
                 ' A Nothing tag compares equal to "", so untagged controls are skipped.
                 If mypanel.Tag <> "" Then
                     Lists.Add(mypanel)
