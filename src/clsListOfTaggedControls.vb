@@ -16,14 +16,14 @@ Public Class clsListOfTaggedControls
 
     Private Sub findTaggedControls(ByVal parentControl As Control)
         Try
-            For Each mypanel As Control In parentControl.Controls
+            For Each childControl As Control In parentControl.Controls
                 ' A Nothing tag compares equal to "", so untagged controls are skipped.
-                If mypanel.Tag <> "" Then
-                    Lists.Add(mypanel)
+                If childControl.Tag <> "" Then
+                    Lists.Add(childControl)
                 End If
-                If mypanel.HasChildren Then
+                If childControl.HasChildren Then
                     ' An error inside a nested container is logged there, and this loop continues.
-                    findTaggedControls(mypanel)
+                    findTaggedControls(childControl)
                 End If
 
             Next
